@@ -1,0 +1,103 @@
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.IO
+
+''' <summary>
+''' Stored by BinaryFormatter under these type and field names. Renaming stops an existing
+''' ClassPilSizes.Bin from loading.
+''' </summary>
+<Serializable()> Public Class ClPilSizes
+    Friend pilSize1 As String
+    Friend pilSize2 As String
+    Friend pilSize3 As String
+    Friend pilSize4 As String
+    Friend pilSize5 As String
+    Friend pilSize6 As String
+    Friend pilSize7 As String
+
+End Class
+
+''' <summary>
+''' Fills the three pilaster size drop-downs on the wall form from ClassPilSizes.Bin. When that
+''' file is missing, it writes seven default labels.
+''' </summary>
+Public Class ClPilCboSize
+
+    Dim PilSizes As New ClPilSizes
+
+    ''' <summary>
+    ''' The file name is relative to the current directory. On the call that writes the
+    ''' defaults, the drop-downs receive nothing.
+    ''' </summary>
+    Public Sub LoadPilSizes()
+
+        Dim BinReader As BinaryFormatter
+        Dim FsRead As FileStream
+        Dim BinWriter As BinaryFormatter
+        Dim FsWrite As IO.Stream
+
+        Dim pil1Size As String
+        Dim pil2Size As String
+        Dim pil3Size As String
+        Dim pil4Size As String
+        Dim pil5Size As String
+        Dim pil6Size As String
+        Dim pil7Size As String
+
+        Dim aValue() As String
+
+        'The following code reads the PilSizes values from the saved BinWirter file "ClassPilSizes.Bin" 
+        If File.Exists("ClassPilSizes.Bin") = True Then
+            FsRead = File.OpenRead("ClassPilSizes.Bin")
+            BinReader = New BinaryFormatter
+            PilSizes = DirectCast(BinReader.Deserialize(FsRead), ClPilSizes)
+            FsRead.Close()
+            pil1Size = PilSizes.pilSize1
+            pil2Size = PilSizes.pilSize2
+            pil3Size = PilSizes.pilSize3
+            pil4Size = PilSizes.pilSize4
+            pil5Size = PilSizes.pilSize5
+            pil6Size = PilSizes.pilSize6
+            pil7Size = PilSizes.pilSize7
+
+
+            ' The array order sets each item's index in the drop-downs, with pilSize1 at index
+            ' 0.
+            aValue = New String() {pil1Size, pil2Size, pil3Size, pil4Size, pil5Size, pil6Size, pil7Size}
+
+
+            'This cycles through the Array Values and adds the values to each of the combo box in the Wall
+            For Each s As String In aValue
+                FormWalls.CboPil1Size.Items.Add(s)
+                FormWalls.CboPil2Size.Items.Add(s)
+                FormWalls.CboPil3Size.Items.Add(s)
+
+
+            Next
+
+        End If
+
+        ' Returning keeps an existing file, and any labels edited in it, from being replaced
+        ' by the defaults.
+        If File.Exists("ClassPilSizes.Bin") = True Then
+
+            Exit Sub
+        End If
+        ' If ClassPilSizes.Bin does not exist this part of the module is run.
+
+
+        PilSizes.pilSize1 = "4"" x 16"" x 4'"
+        PilSizes.pilSize2 = "4"" x 16"" x 6'"
+        PilSizes.pilSize3 = "4"" x 16"" x 8'"
+        PilSizes.pilSize4 = "4"" x 16"" x 9'"
+        PilSizes.pilSize5 = "4"" x 16"" x 10'"
+        PilSizes.pilSize6 = "4"" x 16"" x 12'"
+        PilSizes.pilSize7 = "4"" x 16"" x 16'"
+
+        FsWrite = File.Create("ClassPilSizes.Bin")
+        BinWriter = New BinaryFormatter
+        BinWriter.Serialize(FsWrite, PilSizes)
+        FsWrite.Close()
+
+    End Sub
+
+End Class
