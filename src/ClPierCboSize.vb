@@ -28,6 +28,9 @@ Public Class ClPierCboSize
 
             Dim pStrings() As String = {p1, p2, p3, p4, p5, p6}
 
+            ' Clearing first keeps repeated calls from adding the sizes twice.
+            FormFooting.CboP1Size.Items.Clear()
+            FormFooting.CboP2Size.Items.Clear()
             ' Both lists share one order, so index 0 here is pSize1 in ClPierMath.
             Dim tr As String
             For Each tr In pStrings

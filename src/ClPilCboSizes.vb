@@ -100,4 +100,20 @@ Public Class ClPilCboSize
 
     End Sub
 
+    ''' <summary>
+    ''' Height in feet from each default label, e.g. index 2, 4" x 16" x 8', gives 8. Other indexes
+    ''' return 0.
+    ''' </summary>
+    Public Function PilasterHeight(ByVal PilSizeIndex As Integer) As Integer
+        Select Case PilSizeIndex
+            Case 0 : Return 4
+            Case 1 : Return 6
+            Case 2 : Return 8
+            Case 3 : Return 9
+            Case 4 : Return 10
+            Case 5 : Return 12
+            Case 6 : Return 16
+        End Select
+    End Function
+
 End Class

@@ -27,6 +27,33 @@ Partial Public Class FrmWalls
     Friend WithEvents TxtTotAbolts As System.Windows.Forms.TextBox
     Friend WithEvents Label28 As System.Windows.Forms.Label
 
+    'Lineal feet and horizontal bar counts of walls 1-8 and the curved wall
+    Private W1LF, W2LF, W3LF, W4LF, W5LF, W6LF, W7LF, W8LF, WcLF As Single
+    Private W1Hbar, W2Hbar, W3Hbar, W4Hbar, W5Hbar, W6Hbar, W7Hbar, W8Hbar, WcHbar As Single
+
+    'Bar in lineal feet by size, totals and each wall
+    Private Bar3T, Bar4T, Bar5T, Bar6T, Bar7T, Bar8T As Single
+    Private W1Bar3, W2Bar3, W3Bar3, W4Bar3, W5Bar3, W6Bar3, W7Bar3, W8Bar3, WcBar3 As Single
+    Private W1Bar4, W2Bar4, W3Bar4, W4Bar4, W5Bar4, W6Bar4, W7Bar4, W8Bar4, WcBar4 As Single
+    Private W1Bar5, W2Bar5, W3Bar5, W4Bar5, W5Bar5, W6Bar5, W7Bar5, W8Bar5, WcBar5 As Single
+    Private W1Bar6, W2Bar6, W3Bar6, W4Bar6, W5Bar6, W6Bar6, W7Bar6, W8Bar6, WcBar6 As Single
+    Private W1Bar7, W2Bar7, W3Bar7, W4Bar7, W5Bar7, W6Bar7, W7Bar7, W8Bar7, WcBar7 As Single
+    Private W1Bar8, W2Bar8, W3Bar8, W4Bar8, W5Bar8, W6Bar8, W7Bar8, W8Bar8, WcBar8 As Single
+
+    'Concrete in cubic yards
+    Private W1TConc, W2TConc, W3TConc, W4TConc, W5TConc, W6TConc, W7TConc, W8TConc, WcTConc, WTotalConc As Single
+
+    'Pilasters 1-3
+    Private P1Concrete, P2Concrete, P3Concrete As Single
+    Private P1Bar3, P1Bar4, P1Bar5, P1Bar6, P1Bar7, P1Bar8 As Single
+    Private P2Bar3, P2Bar4, P2Bar5, P2Bar6, P2Bar7, P2Bar8 As Single
+    Private P3Bar3, P3Bar4, P3Bar5, P3Bar6, P3Bar7, P3Bar8 As Single
+
+    Private BarSizeIndex As Integer
+
+    'Anchor bolts
+    Private W1ABolt, W2ABolt, W3ABolt, W4ABolt, W5ABolt, W6ABolt, W7ABolt, W8ABolt, WcABolt, ABoltTotalQ As Integer
+
     Private Sub FrmWalls_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
@@ -655,5 +682,151 @@ Partial Public Class FrmWalls
                 W4Bar8 = TotalBarQuan
         End Select
 
+    End Sub
+    ''' <summary>
+    ''' Reads each wall's lineal feet and horizontal bar count into its field; empty or non-numeric
+    ''' text counts as 0.
+    ''' </summary>
+    Private Sub HouseKeeping()
+        W1LF = BoxValue(TxtW1Lf)
+        W2LF = BoxValue(TxtW2Lf)
+        W3LF = BoxValue(TxtW3Lf)
+        W4LF = BoxValue(TxtW4Lf)
+        W5LF = BoxValue(TxtW5Lf)
+        W6LF = BoxValue(TxtW6Lf)
+        W7LF = BoxValue(TxtW7Lf)
+        W8LF = BoxValue(TxtW8Lf)
+
+        W1Hbar = BoxValue(TxtW1HBar)
+        W2Hbar = BoxValue(TxtW2HBar)
+        W3Hbar = BoxValue(TxtW3HBar)
+        W4Hbar = BoxValue(TxtW4HBar)
+        W5Hbar = BoxValue(TxtW5HBar)
+        W6Hbar = BoxValue(TxtW6HBar)
+        W7Hbar = BoxValue(TxtW7HBar)
+        W8Hbar = BoxValue(TxtW8HBar)
+        WcHbar = BoxValue(TxtWcHBar)
+    End Sub
+    ''' <summary>
+    ''' Vertical bar spacing in feet for a CboWnVBar index, from the shared spacing table.
+    ''' </summary>
+    Private Function Spacing(ByVal SpaceIndex As Integer) As Single
+        Return BarSpacing.BarSpacingFunction(SpaceIndex)
+    End Function
+    ''' <summary>
+    ''' Walls 5 to 8 take the steps of Wall1Calc with their own controls and fields.
+    ''' </summary>
+    Private Sub Wall5Calc()
+        If IsNumeric(TxtW5Lf.Text) Then WallSteps(CboW5Size, W5LF, TxtW5TC, W5Hbar, CboW5VBar, CboW5BarSize, W5TConc, W5Bar3, W5Bar4, W5Bar5, W5Bar6, W5Bar7, W5Bar8)
+    End Sub
+    Private Sub Wall6Calc()
+        If IsNumeric(TxtW6Lf.Text) Then WallSteps(CboW6Size, W6LF, TxtW6TC, W6Hbar, CboW6VBar, CboW6BarSize, W6TConc, W6Bar3, W6Bar4, W6Bar5, W6Bar6, W6Bar7, W6Bar8)
+    End Sub
+    Private Sub Wall7Calc()
+        If IsNumeric(TxtW7Lf.Text) Then WallSteps(CboW7Size, W7LF, TxtW7TC, W7Hbar, CboW7VBar, CboW7BarSize, W7TConc, W7Bar3, W7Bar4, W7Bar5, W7Bar6, W7Bar7, W7Bar8)
+    End Sub
+    Private Sub Wall8Calc()
+        If IsNumeric(TxtW8Lf.Text) Then WallSteps(CboW8Size, W8LF, TxtW8TC, W8Hbar, CboW8VBar, CboW8BarSize, W8TConc, W8Bar3, W8Bar4, W8Bar5, W8Bar6, W8Bar7, W8Bar8)
+    End Sub
+    ''' <summary>
+    ''' The curved wall: its lineal feet are the arc of the radius (feet plus inches / 12) through
+    ''' the angle that starts CboAngle's text, e.g. 20 ft at 90 Degrees gives 31.4 LF. With no angle
+    ''' or a non-numeric radius the curve adds nothing.
+    ''' </summary>
+    Private Sub WallcCalc()
+        If CboAngle.SelectedIndex < 0 Or IsNumeric(TxtWcLF.Text) = False Then Exit Sub
+        WcLF = (CSng(TxtWcLF.Text) + BoxValue(TxtWcLin) / 12) * Val(CboAngle.Text) * Math.PI / 180
+        TxtCurvedLF.Text = Format(WcLF, "###,###.#")
+        WallSteps(CboWcSize, WcLF, TxtWcTc, WcHbar, CboWcVBar, CboWcBarSize, WcTConc, WcBar3, WcBar4, WcBar5, WcBar6, WcBar7, WcBar8)
+    End Sub
+    ''' <summary>
+    ''' Wall1Calc's concrete and bar for one wall with a numeric length. ResetToZero has zeroed the
+    ''' fields passed in, so a wall with no size adds nothing.
+    ''' </summary>
+    Private Sub WallSteps(ByVal CboSize As ComboBox, ByVal WallLF As Single, ByVal TxtTC As TextBox, ByVal WallHbar As Single, _
+                          ByVal CboVBar As ComboBox, ByVal CboBarSize As ComboBox, ByRef TConc As Single, ByRef Bar3 As Single, _
+                          ByRef Bar4 As Single, ByRef Bar5 As Single, ByRef Bar6 As Single, ByRef Bar7 As Single, ByRef Bar8 As Single)
+        Dim ThickConst As Single
+        Dim LinXFTQuan As Single
+
+        If CboSize.SelectedIndex < 0 Then Exit Sub
+        If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
+            MessageBox.Show("You need to select the Preferences" + Chr(13) + "either 5/8 or Nominal size", "Select Wall Thicknes")
+        End If
+        If FormPrefs.RdoWallActualSize.Checked = True Then
+            ThickConst = WallLoadControls.ActWallSizeConstant(CboSize.SelectedIndex)
+        End If
+        If FormPrefs.RdoWallNominalSize.Checked = True Then
+            ThickConst = WallLoadControls.NomWallSizeConstant(CboSize.SelectedIndex)
+        End If
+        TConc = ThickConst * WallLF / 27
+        TxtTC.Text = Format(TConc, "###,###.#")
+
+        If CboVBar.SelectedIndex >= 1 Then LinXFTQuan = CInt(WallLF / Spacing(CboVBar.SelectedIndex))
+        BarToSize(CboBarSize.SelectedIndex, WallLF * WallHbar * 1.1 + LinXFTQuan * (WallLoadControls.WallHeight(CboSize.SelectedIndex) - 0.5), _
+                  Bar3, Bar4, Bar5, Bar6, Bar7, Bar8)
+    End Sub
+    ''' <summary>
+    ''' Puts the lineal feet of bar into the field of its size: index 0 to 5 is #3 to #8, and any
+    ''' other index adds no bar.
+    ''' </summary>
+    Private Sub BarToSize(ByVal SizeIndex As Integer, ByVal TotalBarQuan As Single, ByRef Bar3 As Single, ByRef Bar4 As Single, _
+                          ByRef Bar5 As Single, ByRef Bar6 As Single, ByRef Bar7 As Single, ByRef Bar8 As Single)
+        Select Case SizeIndex
+            Case 0 : Bar3 = TotalBarQuan
+            Case 1 : Bar4 = TotalBarQuan
+            Case 2 : Bar5 = TotalBarQuan
+            Case 3 : Bar6 = TotalBarQuan
+            Case 4 : Bar7 = TotalBarQuan
+            Case 5 : Bar8 = TotalBarQuan
+        End Select
+    End Sub
+    ''' <summary>
+    ''' Pilasters 1 to 3: quantity times a 4" x 16" section at the chosen height, and each
+    ''' pilaster's vertical bars 0.5 ft shorter than it, as in Wall1Calc. E.g. two of 8 ft with 2
+    ''' bars give 0.26 CY and 30 LF.
+    ''' </summary>
+    Private Sub PilasterConcrete()
+        PilasterSteps(CboPil1Size, TxtW1PilQ, TxtPil1BarQ, CboPil1BarSize, LblPil1Conc, P1Concrete, P1Bar3, P1Bar4, P1Bar5, P1Bar6, P1Bar7, P1Bar8)
+        PilasterSteps(CboPil2Size, TxtW2PilQ, TxtPil2BarQ, CboPil2BarSize, LblPil2Conc, P2Concrete, P2Bar3, P2Bar4, P2Bar5, P2Bar6, P2Bar7, P2Bar8)
+        PilasterSteps(CboPil3Size, TxtW3PilQ, TxtPil3BarQ, CboPil3BarSize, LblPil3Conc, P3Concrete, P3Bar3, P3Bar4, P3Bar5, P3Bar6, P3Bar7, P3Bar8)
+    End Sub
+    Private Sub PilasterSteps(ByVal CboSize As ComboBox, ByVal TxtQ As TextBox, ByVal TxtBarQ As TextBox, ByVal CboBarSize As ComboBox, _
+                              ByVal LblConc As Label, ByRef Concrete As Single, ByRef Bar3 As Single, ByRef Bar4 As Single, _
+                              ByRef Bar5 As Single, ByRef Bar6 As Single, ByRef Bar7 As Single, ByRef Bar8 As Single)
+        Dim Height As Single
+
+        Concrete = 0
+        Bar3 = 0
+        Bar4 = 0
+        Bar5 = 0
+        Bar6 = 0
+        Bar7 = 0
+        Bar8 = 0
+        If CboSize.SelectedIndex >= 0 And IsNumeric(TxtQ.Text) Then
+            Height = PilasterSizes.PilasterHeight(CboSize.SelectedIndex)
+            Concrete = CSng(TxtQ.Text) * (4 / 12 * 16 / 12 * Height) / 27
+            BarToSize(CboBarSize.SelectedIndex, CSng(TxtQ.Text) * BoxValue(TxtBarQ) * (Height - 0.5), Bar3, Bar4, Bar5, Bar6, Bar7, Bar8)
+        End If
+        LblConc.Text = Format(Concrete, "0.00")
+    End Sub
+    ''' <summary>
+    ''' Anchor bolts along each wall at the preferred spacing, e.g. 100 LF at 6 ft gives 17. While
+    ''' the spacing is 0 every count stays 0.
+    ''' </summary>
+    Private Sub ABoltsCalc()
+        Dim Space As Single = FormPrefs.mABoltSpace
+
+        If Space = 0 Then Exit Sub
+        W1ABolt = CInt(W1LF / Space)
+        W2ABolt = CInt(W2LF / Space)
+        W3ABolt = CInt(W3LF / Space)
+        W4ABolt = CInt(W4LF / Space)
+        W5ABolt = CInt(W5LF / Space)
+        W6ABolt = CInt(W6LF / Space)
+        W7ABolt = CInt(W7LF / Space)
+        W8ABolt = CInt(W8LF / Space)
+        WcABolt = CInt(WcLF / Space)
+        ABoltTotalQ = W1ABolt + W2ABolt + W3ABolt + W4ABolt + W5ABolt + W6ABolt + W7ABolt + W8ABolt + WcABolt
     End Sub
 End Class
