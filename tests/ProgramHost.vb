@@ -28,11 +28,12 @@ Friend Module ProgramHost
     End Sub
 
     ''' <summary>
-    ''' Ends the running program, if any, and starts it again: My.Forms' FrmMain is shown, which
-    ''' runs FrmMain_Load.
+    ''' Ends the running program, if any, and starts it again as My.MyApplication does: My.Forms'
+    ''' FrmMain is run, which runs FrmMain_Load.
     ''' </summary>
     Public Function Start() As FrmMain
         Dim Ready As New ManualResetEvent(False)
+        Dim Main As FrmMain = Nothing
 
         StopProgram()
         ' A new process starts with a new ProgramActivation.
@@ -44,16 +45,12 @@ Friend Module ProgramHost
                                   AddHandler Answerer.Tick, AddressOf AnswerBoxes
                                   Answerer.Start()
                                   Ready.Set()
-                                  Application.Run()
+                                  Application.Run(Global.Poured_Concrete_2009.My.MyProject.Forms.FrmMain)
                               End Sub)
         UiThread.SetApartmentState(ApartmentState.STA)
         UiThread.Start()
         Ready.WaitOne()
-        Dim Main As FrmMain = Nothing
-        OnUi(Sub()
-                 Main = Global.Poured_Concrete_2009.My.MyProject.Forms.FrmMain
-                 Main.Show()
-             End Sub)
+        OnUi(Sub() Main = MainForm)
         Return Main
     End Function
 
@@ -83,16 +80,17 @@ Friend Module ProgramHost
 
     Public Sub StopProgram()
         If UiThread Is Nothing Then Exit Sub
-        OnUi(Sub() Application.ExitThread())
+        OnUi(Sub() MainForm.Close())
         UiThread.Join()
         UiThread = Nothing
     End Sub
 
     ''' <summary>
-    ''' Saves the preferences through FrmPrefs as a user would.
+    ''' Saves the preferences through File > Preferences as a user would.
     ''' </summary>
     Public Sub SavePrefs(ByVal BulkHeight As String, ByVal Nominal As Boolean, ByVal ABoltSpacing As String, ByVal PolySF As String, ByVal WireSF As String)
         OnUi(Sub()
+                 MainForm.PreferencesToolStripMenuItem.PerformClick()
                  FormPrefs.TxtBulkHeight.Text = BulkHeight
                  FormPrefs.RdoWallNominalSize.Checked = Nominal
                  FormPrefs.RdoWallActualSize.Checked = Not Nominal
