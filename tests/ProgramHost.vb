@@ -47,6 +47,7 @@ Friend Module ProgramHost
                                   Ready.Set()
                                   Application.Run(Global.Poured_Concrete_2009.My.MyProject.Forms.FrmMain)
                               End Sub)
+        UiThread.IsBackground = True
         UiThread.SetApartmentState(ApartmentState.STA)
         UiThread.Start()
         Ready.WaitOne()
@@ -118,3 +119,16 @@ Friend Module ProgramHost
     End Sub
 
 End Module
+
+''' <summary>
+''' The one collection of all tests; after the last, the program is closed as File > Exit does, so
+''' that no UI thread is left when the test process ends.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramCollection), IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopProgram()
+    End Sub
+End Class
