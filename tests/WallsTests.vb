@@ -4,7 +4,7 @@ Public Class WallsTests
     ''' <summary>
     ''' Preferences of the examples: bulkhead 2 ft, nominal or actual walls, anchor bolts every 6 ft.
     ''' </summary>
-    Private Sub StartWithPrefs(ByVal Nominal As Boolean, Optional ByVal ABoltSpacing As String = "6")
+    Friend Shared Sub StartWithPrefs(ByVal Nominal As Boolean, Optional ByVal ABoltSpacing As String = "6")
         StartTwice()
         SavePrefs("2", Nominal, ABoltSpacing, "2000", "750")
     End Sub
@@ -12,7 +12,7 @@ Public Class WallsTests
     ''' <summary>
     ''' Wall 1: 8" x 8', 100 LF, 2 horizontal bars, verticals at the given spacing index, #4 bar.
     ''' </summary>
-    Private Sub EnterWall1(ByVal VBarIndex As Integer)
+    Friend Shared Sub EnterWall1(ByVal VBarIndex As Integer)
         FormWalls.CboW1Size.SelectedIndex = 3
         FormWalls.TxtW1Lf.Text = "100"
         FormWalls.TxtW1HBar.Text = "2"
