@@ -21,6 +21,7 @@ Public Class StartTests
                  Assert.Equal("16""x8""", FormFooting.CboF1Size.Items(0))
                  Assert.Equal(20, FormFooting.CboF2Size.Items.Count)
                  Assert.Equal(6, FormFooting.CboP1Size.Items.Count)
+                 Assert.Equal(6, FormFooting.CboP2Size.Items.Count)
                  Assert.Equal(6, FormFooting.CboF1BarSize.Items.Count)
                  Assert.Equal(18, FormFooting.CboF1Dowel.Items.Count)
                  Assert.Equal(22, FormWalls.CboW8Size.Items.Count)
