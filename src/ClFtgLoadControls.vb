@@ -15,12 +15,15 @@ Public Class ClFtgLoadControls
             Dim myStream As Stream
             Dim binFtg As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
             myStream = File.OpenRead("ClassFootingSizes.Bin")
-            binFtg = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            ' The binder rejects any stored type other than ClFootingSizeString, so moving or
-            ' renaming that class makes existing files unreadable.
-            binFtg.Binder = New ClTypeBinder(GetType(ClFootingSizeString))
-            FootingSizeString = CType(binFtg.Deserialize(myStream), ClFootingSizeString)
-            myStream.Close()
+            Try
+                binFtg = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                ' The binder rejects any stored type other than ClFootingSizeString, so moving or
+                ' renaming that class makes existing files unreadable.
+                binFtg.Binder = New ClTypeBinder(GetType(ClFootingSizeString))
+                FootingSizeString = CType(binFtg.Deserialize(myStream), ClFootingSizeString)
+            Finally
+                myStream.Close()
+            End Try
 
             Dim Size0 As String = FootingSizeString.Size0
             Dim Size1 As String = FootingSizeString.Size1

@@ -49,9 +49,13 @@ Public Class ClHaunchSize
         'The following code reads the HaunchString values from the saved BinWirter file "ClassHaunchSizes.Bin" 
         If File.Exists("ClassHaunchSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassHaunchSizes.Bin")
-            BinReader = New BinaryFormatter
-            HaunchString = DirectCast(BinReader.Deserialize(FsRead), ClSlabFunctions)
-            FsRead.Close()
+            Try
+                BinReader = New BinaryFormatter
+                BinReader.Binder = New ClTypeBinder(GetType(ClSlabFunctions))
+                HaunchString = DirectCast(BinReader.Deserialize(FsRead), ClSlabFunctions)
+            Finally
+                FsRead.Close()
+            End Try
             H16x8 = HaunchString.H16x8
             H20x8 = HaunchString.H20x8
             H24x8 = HaunchString.H24x8

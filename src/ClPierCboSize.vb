@@ -13,11 +13,14 @@ Public Class ClPierCboSize
             Dim myStream As Stream
             Dim binPierSizes As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
             myStream = File.OpenRead("ClassPierSizes.Bin")
-            binPierSizes = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            ' Only ClPierSizes may come out of the file; any other stored type throws.
-            binPierSizes.Binder = New ClTypeBinder(GetType(ClPierSizes))
-            PierSizes = CType(binPierSizes.Deserialize(myStream), ClPierSizes)
-            myStream.Close()
+            Try
+                binPierSizes = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                ' Only ClPierSizes may come out of the file; any other stored type throws.
+                binPierSizes.Binder = New ClTypeBinder(GetType(ClPierSizes))
+                PierSizes = CType(binPierSizes.Deserialize(myStream), ClPierSizes)
+            Finally
+                myStream.Close()
+            End Try
 
             Dim p1 As String = PierSizes.pSize1
             Dim p2 As String = PierSizes.pSize2

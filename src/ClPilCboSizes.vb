@@ -48,9 +48,13 @@ Public Class ClPilCboSize
         'The following code reads the PilSizes values from the saved BinWirter file "ClassPilSizes.Bin" 
         If File.Exists("ClassPilSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassPilSizes.Bin")
-            BinReader = New BinaryFormatter
-            PilSizes = DirectCast(BinReader.Deserialize(FsRead), ClPilSizes)
-            FsRead.Close()
+            Try
+                BinReader = New BinaryFormatter
+                BinReader.Binder = New ClTypeBinder(GetType(ClPilSizes))
+                PilSizes = DirectCast(BinReader.Deserialize(FsRead), ClPilSizes)
+            Finally
+                FsRead.Close()
+            End Try
             pil1Size = PilSizes.pilSize1
             pil2Size = PilSizes.pilSize2
             pil3Size = PilSizes.pilSize3

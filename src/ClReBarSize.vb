@@ -34,10 +34,14 @@ Public Class ClReBarSize
         'The following code reads the BarSizesString values from the saved BinWirter file "ClassReBarSizes.Bin" 
         If File.Exists("ClassReBarSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassReBarSizes.Bin")
-            BinReader = New BinaryFormatter
-            ' The file must hold a ClReBarSizeString. Any other type makes DirectCast throw.
-            BarSizesString = DirectCast(BinReader.Deserialize(FsRead), ClReBarSizeString)
-            FsRead.Close()
+            Try
+                BinReader = New BinaryFormatter
+                BinReader.Binder = New ClTypeBinder(GetType(ClReBarSizeString))
+                ' The file must hold a ClReBarSizeString. The binder throws on any other stored type.
+                BarSizesString = DirectCast(BinReader.Deserialize(FsRead), ClReBarSizeString)
+            Finally
+                FsRead.Close()
+            End Try
 
             Bar3 = BarSizesString.Bar3
             Bar4 = BarSizesString.Bar4

@@ -72,11 +72,15 @@ Public Class ClBarSpacing
         'The following code reads the BarSpacingStrings values from the saved BinWirter file "ClassReBarSpacing.Bin" 
         If File.Exists("ClassReBarSpacing.Bin") = True Then
             FsRead = File.OpenRead("ClassReBarSpacing.Bin")
-            BinReader = New BinaryFormatter
-            ' The file must hold a ClReBarSpacingStrings. Any other type makes DirectCast
-            ' throw.
-            BarSpacingStrings = DirectCast(BinReader.Deserialize(FsRead), ClReBarSpacingStrings)
-            FsRead.Close()
+            Try
+                BinReader = New BinaryFormatter
+                BinReader.Binder = New ClTypeBinder(GetType(ClReBarSpacingStrings))
+                ' The file must hold a ClReBarSpacingStrings. The binder throws on any other
+                ' stored type.
+                BarSpacingStrings = DirectCast(BinReader.Deserialize(FsRead), ClReBarSpacingStrings)
+            Finally
+                FsRead.Close()
+            End Try
             ReNoDowel = BarSpacingStrings.NoDowels
             ReBarSix = BarSpacingStrings.iSix
             ReBarEight = BarSpacingStrings.iEight

@@ -42,9 +42,13 @@ Public Class ClSlabSize
         'The following code reads the SlabString values from the saved BinWirter file "ClassSlabSizes.Bin" 
         If File.Exists("ClassSlabSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassSlabSizes.Bin")
-            BinReader = New BinaryFormatter
-            SlabString = DirectCast(BinReader.Deserialize(FsRead), ClSlabThick)
-            FsRead.Close()
+            Try
+                BinReader = New BinaryFormatter
+                BinReader.Binder = New ClTypeBinder(GetType(ClSlabThick))
+                SlabString = DirectCast(BinReader.Deserialize(FsRead), ClSlabThick)
+            Finally
+                FsRead.Close()
+            End Try
             Slab2 = SlabString.Slab2
             Slab4 = SlabString.Slab4
             Slab6 = SlabString.Slab6

@@ -81,11 +81,15 @@ Public Class WallSize
         'The following code reads the WallSizeString values from the saved BinWirter file "ClassWallSizes.Bin" 
         If File.Exists("ClassWallSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassWallSizes.Bin")
-            BinReader = New BinaryFormatter
-            ' A file holding any other type makes DirectCast throw before any drop-down is
-            ' touched.
-            WallSizeString = DirectCast(BinReader.Deserialize(FsRead), ClWallSizeString)
-            FsRead.Close()
+            Try
+                BinReader = New BinaryFormatter
+                BinReader.Binder = New ClTypeBinder(GetType(ClWallSizeString))
+                ' The binder throws on a file holding any other type, before that type is built
+                ' or any drop-down is touched.
+                WallSizeString = DirectCast(BinReader.Deserialize(FsRead), ClWallSizeString)
+            Finally
+                FsRead.Close()
+            End Try
             Wsize1 = WallSizeString.Wsize1
             Wsize2 = WallSizeString.Wsize2
             Wsize3 = WallSizeString.Wsize3

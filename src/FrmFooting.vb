@@ -113,6 +113,7 @@ Public Class FrmFooting
         If Not IsNumeric(FormPrefs.TxtBulkHeight.Text) Then
             MessageBox.Show("Missing Bulkhead height in the preferences.", "Missing Bulk Info.", MessageBoxButtons.OK)
             FormPrefs.Show()
+            Exit Sub
         End If
         'Check for Wall size
         If FormPrefs.RdoWallActualSize.Checked = False And FormPrefs.RdoWallNominalSize.Checked = False Then

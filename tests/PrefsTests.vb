@@ -50,7 +50,11 @@ Public Class PrefsTests
         SavePrefs("", True, "6", "2000", "750")
         OnUi(Sub()
                  Assert.Equal(0.0F, FormPrefs.mBulkHeight)
+                 FootingTests.EnterFooting1()
                  FormFooting.CalcFooting()
+                 ' Nothing is worked out with a bulkhead height of 0, and nothing is sent to the totals.
+                 Assert.Equal("", FormFooting.TxtFtgTotConc.Text)
+                 Assert.Equal(0.0F, FormTotals.FtgTC)
              End Sub)
         Assert.Equal({"Missing Bulk Info.: Missing Bulkhead height in the preferences."}, Messages)
     End Sub

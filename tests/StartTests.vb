@@ -37,4 +37,24 @@ Public Class StartTests
         Assert.Empty(Messages)
     End Sub
 
+    <Fact>
+    Public Sub SizeListHoldingAnotherTypeIsRefusedUnbuilt()
+        StartTwice()
+        Dim Loaders As New Dictionary(Of String, Action) From {
+            {"ClassReBarSpacing.Bin", AddressOf BarSpacing.LoadReBarSpacing},
+            {"ClassReBarSizes.Bin", AddressOf ReBarSize.LoadBarSizes},
+            {"ClassWallSizes.Bin", AddressOf WallLoadControls.LoadWallSizes},
+            {"ClassPilSizes.Bin", AddressOf PilasterSizes.LoadPilSizes},
+            {"ClassHaunchSizes.Bin", AddressOf HaunchSize.LoadHaunchSizes},
+            {"ClassSlabSizes.Bin", AddressOf SlabSize.LoadSlabSizes}}
+        For Each Loader As KeyValuePair(Of String, Action) In Loaders
+            Using Stream As FileStream = File.Create(Loader.Key)
+                Dim Writer As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                Writer.Serialize(Stream, New Version(1, 2))
+            End Using
+            ' The binder throws before a Version is built; a cast after it would throw InvalidCastException.
+            OnUi(Sub() Assert.Throws(Of Runtime.Serialization.SerializationException)(Loader.Value))
+        Next
+    End Sub
+
 End Class
