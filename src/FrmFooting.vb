@@ -356,7 +356,7 @@ Public Class FrmFooting
     Private Sub Ftg2Calc()
         'Define Local Variables
         Dim fFTGWidth As Single
-        Dim fBulkul As Single
+        Dim fHeight As Single
 
         If F2Size < 0 Then
             Ftg2Conc = 0
@@ -365,8 +365,8 @@ Public Class FrmFooting
                 Ftg2Conc = 0
             Else
                 fFTGWidth = FtgMath.FtgConst(CboF2Size.SelectedIndex)
-                fBulkul = FormPrefs.mBulkHeight
-                Ftg2Conc = ((F2LF + (fBulkul * (F2BulkQ)) - F2PierReducerL) * (fFTGWidth / 144) *
+                fHeight = FormPrefs.mBulkHeight
+                Ftg2Conc = ((F2LF + (fHeight * (F2BulkQ)) - F2PierReducerL) * (fFTGWidth / 144) *
                             (1 + (F2Waste / 100))) / 27
             End If
         End If

@@ -88,7 +88,7 @@ Public Class FrmMain
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBfooting.Click
+    Private Sub TSBfooting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBfooting.Click
         FormFooting.Show()
         FormFooting.BringToFront()
     End Sub
@@ -102,7 +102,7 @@ Public Class FrmMain
         If Response = MsgBoxResult.Yes Then
             FormFooting.ClearFields()
             FormWalls.ClearControls()
-            FormSlab.ClearContrils()
+            FormSlab.ClearControls()
             FormTotals.ClearFields()
         End If
 

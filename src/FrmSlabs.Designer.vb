@@ -22,7 +22,7 @@ Partial Class FrmSlabs
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Txt8BarTotal = New System.Windows.Forms.TextBox()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.Txt7BatTotal = New System.Windows.Forms.TextBox()
+        Me.Txt7BarTotal = New System.Windows.Forms.TextBox()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Txt6BarTot = New System.Windows.Forms.TextBox()
         Me.Label38 = New System.Windows.Forms.Label()
@@ -97,7 +97,7 @@ Partial Class FrmSlabs
         Me.GBMaterial.Controls.Add(Me.Label11)
         Me.GBMaterial.Controls.Add(Me.Txt8BarTotal)
         Me.GBMaterial.Controls.Add(Me.Label12)
-        Me.GBMaterial.Controls.Add(Me.Txt7BatTotal)
+        Me.GBMaterial.Controls.Add(Me.Txt7BarTotal)
         Me.GBMaterial.Controls.Add(Me.Label21)
         Me.GBMaterial.Controls.Add(Me.Txt6BarTot)
         Me.GBMaterial.Controls.Add(Me.Label38)
@@ -153,16 +153,16 @@ Partial Class FrmSlabs
         Me.Label12.TabIndex = 34
         Me.Label12.Text = "#7 ReBar"
         '
-        'Txt7BatTotal
+        'Txt7BarTotal
         '
-        Me.Txt7BatTotal.Location = New System.Drawing.Point(317, 55)
-        Me.Txt7BatTotal.Margin = New System.Windows.Forms.Padding(2)
-        Me.Txt7BatTotal.Name = "Txt7BatTotal"
-        Me.Txt7BatTotal.ReadOnly = True
-        Me.Txt7BatTotal.Size = New System.Drawing.Size(40, 20)
-        Me.Txt7BatTotal.TabIndex = 33
-        Me.Txt7BatTotal.TabStop = False
-        Me.Txt7BatTotal.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Txt7BarTotal.Location = New System.Drawing.Point(317, 55)
+        Me.Txt7BarTotal.Margin = New System.Windows.Forms.Padding(2)
+        Me.Txt7BarTotal.Name = "Txt7BarTotal"
+        Me.Txt7BarTotal.ReadOnly = True
+        Me.Txt7BarTotal.Size = New System.Drawing.Size(40, 20)
+        Me.Txt7BarTotal.TabIndex = 33
+        Me.Txt7BarTotal.TabStop = False
+        Me.Txt7BarTotal.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label21
         '
@@ -867,7 +867,7 @@ Partial Class FrmSlabs
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Txt8BarTotal As System.Windows.Forms.TextBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Txt7BatTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Txt7BarTotal As System.Windows.Forms.TextBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents Txt6BarTot As System.Windows.Forms.TextBox
     Friend WithEvents Label38 As System.Windows.Forms.Label

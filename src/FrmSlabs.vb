@@ -103,7 +103,7 @@ Public Class FrmSlabs
     ''' Clears the inputs and displayed totals only. The private fields keep their old values until
     ''' SlabsCalculate zeroes them.
     ''' </summary>
-    Public Sub ClearContrils()
+    Public Sub ClearControls()
         'clears the slab form
         CboS1BarSize.SelectedIndex = -1
         CboS1Haunch.SelectedIndex = -1
@@ -118,7 +118,7 @@ Public Class FrmSlabs
         Txt4BarTot.Text = ""
         Txt5BarTot.Text = ""
         Txt6BarTot.Text = ""
-        Txt7BatTotal.Text = ""
+        Txt7BarTotal.Text = ""
         Txt8BarTotal.Text = ""
         TxtPolyTot.Text = ""
         TxtS1HaunchBar.Text = ""
@@ -216,9 +216,9 @@ Public Class FrmSlabs
         End If
 
         If Bar7T = 0 Then
-            Txt7BatTotal.Text = "0"
+            Txt7BarTotal.Text = "0"
         Else
-            Txt7BatTotal.Text = Format(Bar7T, "#,###,###.#")
+            Txt7BarTotal.Text = Format(Bar7T, "#,###,###.#")
         End If
 
         If Bar8T = 0 Then

@@ -396,7 +396,7 @@ Partial Public Class FrmWalls
     End Sub
     Private Sub Wall1Calc()
         Dim ThickConst As Single
-        Dim Weight, LinXFTQuan, NetWallLF, TotalBarQuan As Single
+        Dim Yards, VBarQuan, NetWallLF, TotalBarQuan As Single
         Dim BarSizeIndex As Integer
 
         ' A wall with no size or a non-numeric length counts as zero and leaves TxtW1TC as it was.
@@ -412,7 +412,7 @@ Partial Public Class FrmWalls
             W1Bar8 = 0
             Exit Sub
         End If
-        ' The message does not stop the calculation. With neither option checked, Weight stays 0,
+        ' The message does not stop the calculation. With neither option checked, Yards stays 0,
         ' so this wall adds no concrete but its rebar is still counted. The message appears once
         ' for each wall that has input.
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
@@ -422,17 +422,17 @@ Partial Public Class FrmWalls
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW1Size.SelectedIndex)
             ' ThickConst is cubic feet per linear foot of wall, so dividing by 27 gives cubic
             ' yards. Example: a constant of 5.33 on 100 lf gives 533 / 27, about 19.7 cu yd.
-            Weight = ThickConst * W1LF / 27
+            Yards = ThickConst * W1LF / 27
         End If
         ' If both options were checked, this branch runs last and its value wins.
         If FormPrefs.RdoWallNominalSize.Checked = True Then
             ThickConst = WallLoadControls.NomWallSizeConstant(CboW1Size.SelectedIndex)
-            Weight = ThickConst * W1LF / 27
+            Yards = ThickConst * W1LF / 27
         End If
 
-        ' Weight is already in cubic yards. Because the format has only "#" digits, a wall of zero
+        ' Yards already holds cubic yards. Because the format has only "#" digits, a wall of zero
         ' yards shows an empty box rather than 0.
-        W1TConc = Weight
+        W1TConc = Yards
         'Display total concrete
         TxtW1TC.Text = Format(W1TConc, "###,###.#")
         'Calculate wall linear feet X feet/linear ft = cubic feet
@@ -448,12 +448,12 @@ Partial Public Class FrmWalls
         ' Index 0 of the vertical bar list gives no vertical bars, the same as having nothing
         ' selected (-1).
         If CboW1VBar.SelectedIndex < 1 Then
-            LinXFTQuan = 0
+            VBarQuan = 0
         Else
             ' Number of vertical bars is the wall length divided by the chosen spacing, with no
             ' extra bar added for the end. CInt rounds half to even, so 12.5 becomes 12 and 13.5
             ' becomes 14.
-            LinXFTQuan = CInt(W1LF / Spacing(CboW1VBar.SelectedIndex))
+            VBarQuan = CInt(W1LF / Spacing(CboW1VBar.SelectedIndex))
         End If
 
         ' Wall height comes from the size list, so the size index fixes both thickness and height.
@@ -462,7 +462,7 @@ Partial Public Class FrmWalls
         ' Linear feet of bar for this wall: horizontal runs get 10% added, and vertical bars are
         ' counted times their length. Example: 100 lf with 4 horizontal bars, 50 verticals and an
         ' 8 ft height gives 100*4*1.1 = 440 plus 50*7.5 = 375, or 815 lf.
-        TotalBarQuan = W1LF * W1Hbar * 1.1 + LinXFTQuan * NetWallLF
+        TotalBarQuan = W1LF * W1Hbar * 1.1 + VBarQuan * NetWallLF
         ' Indexes 0 to 5 map to bar sizes #3 to #8. The resets above leave only one size holding
         ' this wall's total. With no bar size selected (-1), no case matches and the wall adds no
         ' rebar.
@@ -486,7 +486,7 @@ Partial Public Class FrmWalls
     ''' </summary>
     Private Sub Wall2Calc()
         Dim ThickConst As Single
-        Dim Weight, LinXFTQuan, NetWallLF, TotalBarQuan As Single
+        Dim Yards, VBarQuan, NetWallLF, TotalBarQuan As Single
         Dim BarSizeIndex As Integer
 
         If CboW2Size.SelectedIndex < 0 Or IsNumeric(TxtW2Lf.Text) = False Then
@@ -504,14 +504,14 @@ Partial Public Class FrmWalls
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW2Size.SelectedIndex)
-            Weight = ThickConst * W2LF / 27
+            Yards = ThickConst * W2LF / 27
         End If
         If FormPrefs.RdoWallNominalSize.Checked = True Then
             ThickConst = WallLoadControls.NomWallSizeConstant(CboW2Size.SelectedIndex)
-            Weight = ThickConst * W2LF / 27
+            Yards = ThickConst * W2LF / 27
         End If
 
-        W2TConc = Weight
+        W2TConc = Yards
         'Display total concrete
         TxtW2TC.Text = Format(W2TConc, "###,###.#")
 
@@ -524,13 +524,13 @@ Partial Public Class FrmWalls
         BarSizeIndex = CboW2BarSize.SelectedIndex
 
         If CboW2VBar.SelectedIndex < 1 Then
-            LinXFTQuan = 0
+            VBarQuan = 0
         Else
-            LinXFTQuan = CInt(W2LF / Spacing(CboW2VBar.SelectedIndex))
+            VBarQuan = CInt(W2LF / Spacing(CboW2VBar.SelectedIndex))
         End If
 
         NetWallLF = WallLoadControls.WallHeight(CboW2Size.SelectedIndex) - 0.5
-        TotalBarQuan = W2LF * W2Hbar * 1.1 + LinXFTQuan * NetWallLF
+        TotalBarQuan = W2LF * W2Hbar * 1.1 + VBarQuan * NetWallLF
 
         Select Case BarSizeIndex
             Case 0
@@ -554,7 +554,7 @@ Partial Public Class FrmWalls
     ''' </summary>
     Private Sub Wall3Calc()
         Dim ThickConst As Single
-        Dim Weight, LinXFTQuan, NetWallLF, TotalBarQuan As Single
+        Dim Yards, VBarQuan, NetWallLF, TotalBarQuan As Single
         Dim BarSizeIndex As Integer
 
         If CboW3Size.SelectedIndex < 0 Or IsNumeric(TxtW3Lf.Text) = False Then
@@ -572,14 +572,14 @@ Partial Public Class FrmWalls
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW3Size.SelectedIndex)
-            Weight = ThickConst * W3LF / 27
+            Yards = ThickConst * W3LF / 27
         End If
         If FormPrefs.RdoWallNominalSize.Checked = True Then
             ThickConst = WallLoadControls.NomWallSizeConstant(CboW3Size.SelectedIndex)
-            Weight = ThickConst * W3LF / 27
+            Yards = ThickConst * W3LF / 27
         End If
 
-        W3TConc = Weight
+        W3TConc = Yards
         'Display total concrete
         TxtW3TC.Text = Format(W3TConc, "###,###.#")
 
@@ -592,13 +592,13 @@ Partial Public Class FrmWalls
         BarSizeIndex = CboW3BarSize.SelectedIndex
 
         If CboW3VBar.SelectedIndex < 1 Then
-            LinXFTQuan = 0
+            VBarQuan = 0
         Else
-            LinXFTQuan = CInt(W3LF / Spacing(CboW3VBar.SelectedIndex))
+            VBarQuan = CInt(W3LF / Spacing(CboW3VBar.SelectedIndex))
         End If
 
         NetWallLF = WallLoadControls.WallHeight(CboW3Size.SelectedIndex) - 0.5
-        TotalBarQuan = W3LF * W3Hbar * 1.1 + LinXFTQuan * NetWallLF
+        TotalBarQuan = W3LF * W3Hbar * 1.1 + VBarQuan * NetWallLF
 
         Select Case BarSizeIndex
             Case 0
@@ -621,7 +621,7 @@ Partial Public Class FrmWalls
     ''' </summary>
     Private Sub Wall4Calc()
         Dim ThickConst As Single
-        Dim Weight, LinXFTQuan, NetWallLF, TotalBarQuan As Single
+        Dim Yards, VBarQuan, NetWallLF, TotalBarQuan As Single
         Dim BarSizeIndex As Integer
 
         If CboW4Size.SelectedIndex < 0 Or IsNumeric(TxtW4Lf.Text) = False Then
@@ -639,14 +639,14 @@ Partial Public Class FrmWalls
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW4Size.SelectedIndex)
-            Weight = ThickConst * W4LF / 27
+            Yards = ThickConst * W4LF / 27
         End If
         If FormPrefs.RdoWallNominalSize.Checked = True Then
             ThickConst = WallLoadControls.NomWallSizeConstant(CboW4Size.SelectedIndex)
-            Weight = ThickConst * W4LF / 27
+            Yards = ThickConst * W4LF / 27
         End If
 
-        W4TConc = Weight
+        W4TConc = Yards
         'Display total concrete
         TxtW4TC.Text = Format(W4TConc, "###,###.#")
 
@@ -659,13 +659,13 @@ Partial Public Class FrmWalls
         BarSizeIndex = CboW4BarSize.SelectedIndex
 
         If CboW4VBar.SelectedIndex < 1 Then
-            LinXFTQuan = 0
+            VBarQuan = 0
         Else
-            LinXFTQuan = CInt(W4LF / Spacing(CboW4VBar.SelectedIndex))
+            VBarQuan = CInt(W4LF / Spacing(CboW4VBar.SelectedIndex))
         End If
 
         NetWallLF = WallLoadControls.WallHeight(CboW4Size.SelectedIndex) - 0.5
-        TotalBarQuan = W4LF * W4Hbar * 1.1 + LinXFTQuan * NetWallLF
+        TotalBarQuan = W4LF * W4Hbar * 1.1 + VBarQuan * NetWallLF
 
         Select Case BarSizeIndex
             Case 0
@@ -747,7 +747,7 @@ Partial Public Class FrmWalls
                           ByVal CboVBar As ComboBox, ByVal CboBarSize As ComboBox, ByRef TConc As Single, ByRef Bar3 As Single, _
                           ByRef Bar4 As Single, ByRef Bar5 As Single, ByRef Bar6 As Single, ByRef Bar7 As Single, ByRef Bar8 As Single)
         Dim ThickConst As Single
-        Dim LinXFTQuan As Single
+        Dim VBarQuan As Single
 
         If CboSize.SelectedIndex < 0 Then Exit Sub
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
@@ -762,8 +762,8 @@ Partial Public Class FrmWalls
         TConc = ThickConst * WallLF / 27
         TxtTC.Text = Format(TConc, "###,###.#")
 
-        If CboVBar.SelectedIndex >= 1 Then LinXFTQuan = CInt(WallLF / Spacing(CboVBar.SelectedIndex))
-        BarToSize(CboBarSize.SelectedIndex, WallLF * WallHbar * 1.1 + LinXFTQuan * (WallLoadControls.WallHeight(CboSize.SelectedIndex) - 0.5), _
+        If CboVBar.SelectedIndex >= 1 Then VBarQuan = CInt(WallLF / Spacing(CboVBar.SelectedIndex))
+        BarToSize(CboBarSize.SelectedIndex, WallLF * WallHbar * 1.1 + VBarQuan * (WallLoadControls.WallHeight(CboSize.SelectedIndex) - 0.5), _
                   Bar3, Bar4, Bar5, Bar6, Bar7, Bar8)
     End Sub
     ''' <summary>
