@@ -1,7 +1,3 @@
-Imports System
-Imports System.Xml.Serialization
-Imports System.Runtime.Serialization.Formatters.Binary
-
 ''' <summary>
 ''' Field order Size0 to Size19 is the list order, so each index matches the same case in FtgConst
 ''' and FtgWidth.

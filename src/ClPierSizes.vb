@@ -1,7 +1,3 @@
-Imports System
-Imports System.Xml.Serialization
-Imports System.Runtime.Serialization.Formatters.Binary
-
 ''' <summary>
 ''' Six pier sizes; pSize1 is list index 0, pSize6 index 5.
 ''' </summary>

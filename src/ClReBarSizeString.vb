@@ -1,7 +1,3 @@
-Imports System
-Imports System.Xml.Serialization
-Imports System.Runtime.Serialization.Formatters.Binary
-
 ''' <summary>
 ''' Serializable holder for six bar size strings, Bar3 through Bar8.
 ''' </summary>

@@ -417,12 +417,12 @@ Public Class FrmFooting
                 If F1DowelSpace <= 0 Then
                     fBarSpacing = 0
                 Else
-                    fBarSpacing = F1LF / BarSpacing.BarSpacingFunction((F1DowelSpace))
+                    fBarSpacing = F1LF / BarSpacing.BarSpacingFunction(F1DowelSpace)
                 End If
                 If F1CrossSpace <= 0 Then
                     fCrossSpacing = 0
                 Else
-                    fCrossSpacing = F1LF / BarSpacing.BarSpacingFunction((F1CrossSpace))
+                    fCrossSpacing = F1LF / BarSpacing.BarSpacingFunction(F1CrossSpace)
                 End If
 
 
@@ -537,11 +537,11 @@ Public Class FrmFooting
             Else
                 If F2DowelSpace <= 0 Then
                     fBarSpacing = 0
-                Else : fBarSpacing = CInt(F2LF / BarSpacing.BarSpacingFunction((F2DowelSpace)))
+                Else : fBarSpacing = CInt(F2LF / BarSpacing.BarSpacingFunction(F2DowelSpace))
                 End If
                 If F2CrossSpace <= 0 Then
                     fCrossSpacing = 0
-                Else : fCrossSpacing = F2LF / BarSpacing.BarSpacingFunction((F2CrossSpace))
+                Else : fCrossSpacing = F2LF / BarSpacing.BarSpacingFunction(F2CrossSpace)
                 End If
 
                 If F2BarSize = 0 Then

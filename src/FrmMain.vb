@@ -97,9 +97,9 @@ Public Class FrmMain
         'Clears all fields
 
         ' Display message to verify action
-        Dim Response As MsgBoxResult
+        Dim Response As DialogResult
         Response = MessageBox.Show("Are you sure? " & vbCrLf & "Clear all fields?", "Clear Fields?", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-        If Response = MsgBoxResult.Yes Then
+        If Response = DialogResult.Yes Then
             FormFooting.ClearFields()
             FormWalls.ClearControls()
             FormSlab.ClearControls()

@@ -361,15 +361,13 @@ Public Class FrmSlabs
         Else
 
             'test for % sign in the text box
-            Dim TestString As String = TxtS1Waste.Text
-
             Dim Waste As Single
             ' Trimming % from both ends lets "10", "10%" and "10.0%" all read as 10. Unreadable
             ' waste means 0, giving a factor of 1.
-            If Not IsNumeric(TestString.Trim(CChar("%"))) Then
+            If Not IsNumeric(TxtS1Waste.Text.Trim("%"c)) Then
                 Waste = 0
             Else
-                Waste = CSng(TxtS1Waste.Text.Trim(CChar("%")))
+                Waste = CSng(TxtS1Waste.Text.Trim("%"c))
             End If
 
             ' The combo's item order must match SlabThick, because the selected index is used as
@@ -399,12 +397,11 @@ Public Class FrmSlabs
         Else
 
             'test for % sign in the text box
-            Dim TestString As String = TxtS2Waste.Text
             Dim Waste As Single
-            If Not IsNumeric(TestString.Trim(CChar("%"))) Then
+            If Not IsNumeric(TxtS2Waste.Text.Trim("%"c)) Then
                 Waste = 0
             Else
-                Waste = CSng(TxtS2Waste.Text.Trim(CChar("%")))
+                Waste = CSng(TxtS2Waste.Text.Trim("%"c))
             End If
             Sl2Thick = CboS2Thick.SelectedIndex    'Get the index for Slab2 Thiccness
 
@@ -430,12 +427,11 @@ Public Class FrmSlabs
         Else
 
             'test for % sign in the text box
-            Dim TestString As String = TxtS3Waste.Text
             Dim Waste As Single
-            If Not IsNumeric(TestString.Trim(CChar("%"))) Then
+            If Not IsNumeric(TxtS3Waste.Text.Trim("%"c)) Then
                 Waste = 0
             Else
-                Waste = CSng(TxtS3Waste.Text.Trim(CChar("%")))
+                Waste = CSng(TxtS3Waste.Text.Trim("%"c))
             End If
 
             Sl3Thick = CboS3Thick.SelectedIndex    'Get the index for Slab3 Thiccness
@@ -467,12 +463,10 @@ Public Class FrmSlabs
 
         End If
         'test for % sign in the text box
-        Dim TestString As String = TxtS1Waste.Text
-
-        If Not IsNumeric(TestString.Trim(CChar("%"))) Then
+        If Not IsNumeric(TxtS1Waste.Text.Trim("%"c)) Then
             Waste = 0
         Else
-            Waste = CSng(TxtS1Waste.Text.Trim(CChar("%")))
+            Waste = CSng(TxtS1Waste.Text.Trim("%"c))
         End If
 
 
@@ -500,12 +494,10 @@ Public Class FrmSlabs
         End If
 
         'test for % sign in the text box
-        Dim TestString As String = TxtS2Waste.Text
-
-        If Not IsNumeric(TestString.Trim(CChar("%"))) Then
+        If Not IsNumeric(TxtS2Waste.Text.Trim("%"c)) Then
             Waste = 0
         Else
-            Waste = CSng(TxtS2Waste.Text.Trim(CChar("%")))
+            Waste = CSng(TxtS2Waste.Text.Trim("%"c))
         End If
 
         H2LF = CSng(TxtS2HaunchLF.Text)
@@ -531,12 +523,10 @@ Public Class FrmSlabs
         End If
 
         'test for % sign in the text box
-        Dim TestString As String = TxtS3Waste.Text
-
-        If Not IsNumeric(TestString.Trim(CChar("%"))) Then
+        If Not IsNumeric(TxtS3Waste.Text.Trim("%"c)) Then
             Waste = 0
         Else
-            Waste = CSng(TxtS3Waste.Text.Trim(CChar("%")))
+            Waste = CSng(TxtS3Waste.Text.Trim("%"c))
         End If
 
         H3LF = CSng(Txts3HaunchLF.Text)

@@ -375,7 +375,7 @@ Partial Public Class FrmWalls
         ' handed on was therefore computed while mABoltSpace was 0, so calculate again after
         ' setting it.
         If FormPrefs.mABoltSpace = 0 Then
-            MessageBox.Show("You have not set the anchor bolt spacing" + Chr(13) + Chr(10) + "in the preferences.", "Preference not set", MessageBoxButtons.OK)
+            MessageBox.Show("You have not set the anchor bolt spacing" & vbCrLf & "in the preferences.", "Preference not set", MessageBoxButtons.OK)
             FormPrefs.Show()
         End If
     End Sub
@@ -416,7 +416,7 @@ Partial Public Class FrmWalls
         ' so this wall adds no concrete but its rebar is still counted. The message appears once
         ' for each wall that has input.
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
-            MessageBox.Show("You need to select the Preferences" + Chr(13) + "either 5/8 or Nominal size", "Select Wall Thicknes")
+            MessageBox.Show("You need to select the Preferences" & vbCr & "either 5/8 or Nominal size", "Select Wall Thicknes")
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW1Size.SelectedIndex)
@@ -500,7 +500,7 @@ Partial Public Class FrmWalls
             Exit Sub
         End If
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
-            MessageBox.Show("You need to select the Preferences" + Chr(13) + "either 5/8 or Nominal size", "Select Wall Thicknes")
+            MessageBox.Show("You need to select the Preferences" & vbCr & "either 5/8 or Nominal size", "Select Wall Thicknes")
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW2Size.SelectedIndex)
@@ -568,7 +568,7 @@ Partial Public Class FrmWalls
             Exit Sub
         End If
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
-            MessageBox.Show("You need to select the Preferences" + Chr(13) + "either 5/8 or Nominal size", "Select Wall Thicknes")
+            MessageBox.Show("You need to select the Preferences" & vbCr & "either 5/8 or Nominal size", "Select Wall Thicknes")
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW3Size.SelectedIndex)
@@ -635,7 +635,7 @@ Partial Public Class FrmWalls
             Exit Sub
         End If
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
-            MessageBox.Show("You need to select the Preferences" + Chr(13) + "either 5/8 or Nominal size", "Select Wall Thicknes")
+            MessageBox.Show("You need to select the Preferences" & vbCr & "either 5/8 or Nominal size", "Select Wall Thicknes")
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboW4Size.SelectedIndex)
@@ -751,7 +751,7 @@ Partial Public Class FrmWalls
 
         If CboSize.SelectedIndex < 0 Then Exit Sub
         If FormPrefs.RdoWallNominalSize.Checked = False And FormPrefs.RdoWallActualSize.Checked = False Then
-            MessageBox.Show("You need to select the Preferences" + Chr(13) + "either 5/8 or Nominal size", "Select Wall Thicknes")
+            MessageBox.Show("You need to select the Preferences" & vbCr & "either 5/8 or Nominal size", "Select Wall Thicknes")
         End If
         If FormPrefs.RdoWallActualSize.Checked = True Then
             ThickConst = WallLoadControls.ActWallSizeConstant(CboSize.SelectedIndex)
