@@ -25,29 +25,13 @@ Public Class ClFtgLoadControls
                 myStream.Close()
             End Try
 
-            Dim Size0 As String = FootingSizeString.Size0
-            Dim Size1 As String = FootingSizeString.Size1
-            Dim Size2 As String = FootingSizeString.Size2
-            Dim Size3 As String = FootingSizeString.Size3
-            Dim Size4 As String = FootingSizeString.Size4
-            Dim Size5 As String = FootingSizeString.Size5
-            Dim Size6 As String = FootingSizeString.Size6
-            Dim Size7 As String = FootingSizeString.Size7
-            Dim Size8 As String = FootingSizeString.Size8
-            Dim Size9 As String = FootingSizeString.Size9
-            Dim Size10 As String = FootingSizeString.Size10
-            Dim Size11 As String = FootingSizeString.Size11
-            Dim Size12 As String = FootingSizeString.Size12
-            Dim Size13 As String = FootingSizeString.Size13
-            Dim Size14 As String = FootingSizeString.Size14
-            Dim Size15 As String = FootingSizeString.Size15
-            Dim Size16 As String = FootingSizeString.Size16
-            Dim Size17 As String = FootingSizeString.Size17
-            Dim Size18 As String = FootingSizeString.Size18
-            Dim Size19 As String = FootingSizeString.Size19
-
-            Dim FtgArr() As String = {Size0, Size1, Size2, Size3, Size4, Size5, Size6, Size7, Size8, Size9, Size10, Size11, _
-                                      Size12, Size13, Size14, Size15, Size16, Size17, Size18, Size19}
+            Dim FtgArr() As String = {FootingSizeString.Size0, FootingSizeString.Size1, FootingSizeString.Size2, _
+                                      FootingSizeString.Size3, FootingSizeString.Size4, FootingSizeString.Size5, _
+                                      FootingSizeString.Size6, FootingSizeString.Size7, FootingSizeString.Size8, _
+                                      FootingSizeString.Size9, FootingSizeString.Size10, FootingSizeString.Size11, _
+                                      FootingSizeString.Size12, FootingSizeString.Size13, FootingSizeString.Size14, _
+                                      FootingSizeString.Size15, FootingSizeString.Size16, FootingSizeString.Size17, _
+                                      FootingSizeString.Size18, FootingSizeString.Size19}
 
             ' Clearing first keeps repeated calls from adding the sizes twice.
             FormFooting.CboF1Size.Items.Clear()

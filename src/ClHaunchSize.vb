@@ -34,16 +34,6 @@ Public Class ClHaunchSize
         Dim BinWriter As BinaryFormatter
         Dim FsWrite As IO.Stream
 
-        Dim H16x8 As String
-        Dim H20x8 As String
-        Dim H24x8 As String
-        Dim H16x10 As String
-        Dim H20x10 As String
-        Dim H24x10 As String
-        Dim H16x12 As String
-        Dim H20x12 As String
-        Dim H24x12 As String
-
         Dim aValue() As String
 
         'The following code reads the HaunchString values from the saved BinWirter file "ClassHaunchSizes.Bin" 
@@ -56,15 +46,6 @@ Public Class ClHaunchSize
             Finally
                 FsRead.Close()
             End Try
-            H16x8 = HaunchString.H16x8
-            H20x8 = HaunchString.H20x8
-            H24x8 = HaunchString.H24x8
-            H16x10 = HaunchString.H16x10
-            H20x10 = HaunchString.H20x10
-            H24x10 = HaunchString.H24x10
-            H16x12 = HaunchString.H16x12
-            H20x12 = HaunchString.H20x12
-            H24x12 = HaunchString.H24x12
 
             'Clears all of the Items in the Setup Combo Boxes
             FormSlab.CboS1Haunch.Items.Clear()
@@ -73,7 +54,9 @@ Public Class ClHaunchSize
 
             ' Labels run width first within each depth. ClSlabSize.HaunchSize maps the same
             ' positions to areas, so this order must not change.
-            aValue = New String() {H16x8, H20x8, H24x8, H16x10, H20x10, H24x10, H16x12, H20x12, H24x12}
+            aValue = New String() {HaunchString.H16x8, HaunchString.H20x8, HaunchString.H24x8, HaunchString.H16x10, _
+                                   HaunchString.H20x10, HaunchString.H24x10, HaunchString.H16x12, HaunchString.H20x12, _
+                                   HaunchString.H24x12}
 
             'This cycles through the Array Values and adds the values to each of the combo box in the Setup file.
             For Each s As String In aValue

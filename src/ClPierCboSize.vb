@@ -22,14 +22,8 @@ Public Class ClPierCboSize
                 myStream.Close()
             End Try
 
-            Dim p1 As String = PierSizes.pSize1
-            Dim p2 As String = PierSizes.pSize2
-            Dim p3 As String = PierSizes.pSize3
-            Dim p4 As String = PierSizes.pSize4
-            Dim p5 As String = PierSizes.pSize5
-            Dim p6 As String = PierSizes.pSize6
-
-            Dim pStrings() As String = {p1, p2, p3, p4, p5, p6}
+            Dim pStrings() As String = {PierSizes.pSize1, PierSizes.pSize2, PierSizes.pSize3, _
+                                        PierSizes.pSize4, PierSizes.pSize5, PierSizes.pSize6}
 
             ' Clearing first keeps repeated calls from adding the sizes twice.
             FormFooting.CboP1Size.Items.Clear()

@@ -35,14 +35,6 @@ Public Class ClPilCboSize
         Dim BinWriter As BinaryFormatter
         Dim FsWrite As IO.Stream
 
-        Dim pil1Size As String
-        Dim pil2Size As String
-        Dim pil3Size As String
-        Dim pil4Size As String
-        Dim pil5Size As String
-        Dim pil6Size As String
-        Dim pil7Size As String
-
         Dim aValue() As String
 
         'The following code reads the PilSizes values from the saved BinWirter file "ClassPilSizes.Bin" 
@@ -55,18 +47,12 @@ Public Class ClPilCboSize
             Finally
                 FsRead.Close()
             End Try
-            pil1Size = PilSizes.pilSize1
-            pil2Size = PilSizes.pilSize2
-            pil3Size = PilSizes.pilSize3
-            pil4Size = PilSizes.pilSize4
-            pil5Size = PilSizes.pilSize5
-            pil6Size = PilSizes.pilSize6
-            pil7Size = PilSizes.pilSize7
 
 
             ' The array order sets each item's index in the drop-downs, with pilSize1 at index
             ' 0.
-            aValue = New String() {pil1Size, pil2Size, pil3Size, pil4Size, pil5Size, pil6Size, pil7Size}
+            aValue = New String() {PilSizes.pilSize1, PilSizes.pilSize2, PilSizes.pilSize3, PilSizes.pilSize4, _
+                                   PilSizes.pilSize5, PilSizes.pilSize6, PilSizes.pilSize7}
 
 
             'This cycles through the Array Values and adds the values to each of the combo box in the Wall

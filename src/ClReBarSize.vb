@@ -21,13 +21,6 @@ Public Class ClReBarSize
         Dim BinWriter As BinaryFormatter
         Dim FsWrite As IO.Stream
 
-        Dim Bar3 As String
-        Dim Bar4 As String
-        Dim Bar5 As String
-        Dim Bar6 As String
-        Dim Bar7 As String
-        Dim Bar8 As String
-
         Dim aValue() As String
 
 
@@ -42,13 +35,6 @@ Public Class ClReBarSize
             Finally
                 FsRead.Close()
             End Try
-
-            Bar3 = BarSizesString.Bar3
-            Bar4 = BarSizesString.Bar4
-            Bar5 = BarSizesString.Bar5
-            Bar6 = BarSizesString.Bar6
-            Bar7 = BarSizesString.Bar7
-            Bar8 = BarSizesString.Bar8
 
             'Clears all of the Items in the Bar Size Combo Boxes
             FormFooting.CboF1BarSize.Items.Clear()
@@ -71,7 +57,8 @@ Public Class ClReBarSize
 
             ' Item order follows this array, #3 first, so index 0 is the first label. Keep the
             ' order when labels are edited in the file.
-            aValue = New String() {Bar3, Bar4, Bar5, Bar6, Bar7, Bar8}
+            aValue = New String() {BarSizesString.Bar3, BarSizesString.Bar4, BarSizesString.Bar5, BarSizesString.Bar6, _
+                                   BarSizesString.Bar7, BarSizesString.Bar8}
             'This cycles through the Array Values and adds the values to each of the Bar Size combo boxes.
             For Each s As String In aValue
                 FormFooting.CboF1BarSize.Items.Add(s)

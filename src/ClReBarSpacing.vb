@@ -47,25 +47,6 @@ Public Class ClBarSpacing
         Dim BinWriter As BinaryFormatter
         Dim FsWrite As IO.Stream
 
-        Dim ReNoDowel As String
-        Dim ReBarSix As String
-        Dim ReBarEight As String
-        Dim ReBarTwelve As String
-        Dim ReBar16 As String
-        Dim ReBarTwo As String
-        Dim ReBar26 As String
-        Dim ReBarThree As String
-        Dim ReBar36 As String
-        Dim ReBarFour As String
-        Dim ReBar46 As String
-        Dim ReBarFive As String
-        Dim ReBar56 As String
-        Dim ReBarSixFt As String
-        Dim ReBar66 As String
-        Dim ReBarSeven As String
-        Dim ReBar76 As String
-        Dim ReBarEightFt As String
-
         Dim aValue() As String
 
 
@@ -81,24 +62,6 @@ Public Class ClBarSpacing
             Finally
                 FsRead.Close()
             End Try
-            ReNoDowel = BarSpacingStrings.NoDowels
-            ReBarSix = BarSpacingStrings.iSix
-            ReBarEight = BarSpacingStrings.iEight
-            ReBarTwelve = BarSpacingStrings.iTwelve
-            ReBar16 = BarSpacingStrings.f16
-            ReBarTwo = BarSpacingStrings.f2
-            ReBar26 = BarSpacingStrings.f26
-            ReBarThree = BarSpacingStrings.f3
-            ReBar36 = BarSpacingStrings.f36
-            ReBarFour = BarSpacingStrings.f4
-            ReBar46 = BarSpacingStrings.f46
-            ReBarFive = BarSpacingStrings.f5
-            ReBar56 = BarSpacingStrings.f56
-            ReBarSixFt = BarSpacingStrings.f6
-            ReBar66 = BarSpacingStrings.f66
-            ReBarSeven = BarSpacingStrings.f7
-            ReBar76 = BarSpacingStrings.f76
-            ReBarEightFt = BarSpacingStrings.f8
 
             'Clears all of the Items in the Spacing Combo Boxes
             FormFooting.CboF1Dowel.Items.Clear()
@@ -118,8 +81,11 @@ Public Class ClBarSpacing
             ' The position here becomes each item's index, and BarSpacingFunction reads
             ' factors by that index. No Dowels must stay at index 0 and the rest in ascending
             ' spacing.
-            aValue = New String() {ReNoDowel, ReBarSix, ReBarEight, ReBarTwelve, ReBar16, ReBarTwo, ReBar26, ReBarThree, ReBar36, ReBarFour, ReBar46, _
-                                    ReBarFive, ReBar56, ReBarSixFt, ReBar66, ReBarSeven, ReBar76, ReBarEightFt}
+            aValue = New String() {BarSpacingStrings.NoDowels, BarSpacingStrings.iSix, BarSpacingStrings.iEight, _
+                                   BarSpacingStrings.iTwelve, BarSpacingStrings.f16, BarSpacingStrings.f2, BarSpacingStrings.f26, _
+                                   BarSpacingStrings.f3, BarSpacingStrings.f36, BarSpacingStrings.f4, BarSpacingStrings.f46, _
+                                   BarSpacingStrings.f5, BarSpacingStrings.f56, BarSpacingStrings.f6, BarSpacingStrings.f66, _
+                                   BarSpacingStrings.f7, BarSpacingStrings.f76, BarSpacingStrings.f8}
 
             'This cycles through the Array Values and adds the values to each of the Spacing combo boxes.
             For Each s As String In aValue

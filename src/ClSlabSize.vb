@@ -31,11 +31,6 @@ Public Class ClSlabSize
         Dim FsWrite As IO.Stream
 
 
-        Dim Slab2 As String
-        Dim Slab4 As String
-        Dim Slab6 As String
-        Dim Slab8 As String
-
 
         Dim aValue() As String
 
@@ -49,10 +44,6 @@ Public Class ClSlabSize
             Finally
                 FsRead.Close()
             End Try
-            Slab2 = SlabString.Slab2
-            Slab4 = SlabString.Slab4
-            Slab6 = SlabString.Slab6
-            Slab8 = SlabString.Slab8
 
             'Clears all of the Items in the setup Combo Boxes
             FormSlab.CboS1Thick.Items.Clear()
@@ -60,7 +51,7 @@ Public Class ClSlabSize
             FormSlab.CboS3Thick.Items.Clear()
 
             'Sets up the Array values.
-            aValue = New String() {Slab2, Slab4, Slab6, Slab8}
+            aValue = New String() {SlabString.Slab2, SlabString.Slab4, SlabString.Slab6, SlabString.Slab8}
             'This cycles through the Array Values and adds the values to each of the combo box in the Setup files.
             For Each s As String In aValue
                 FormSlab.CboS1Thick.Items.Add(s)

@@ -53,29 +53,6 @@ Public Class WallSize
         Dim BinWriter As BinaryFormatter
         Dim FsWrite As IO.Stream
 
-        Dim Wsize1 As String
-        Dim Wsize2 As String
-        Dim Wsize3 As String
-        Dim Wsize4 As String
-        Dim Wsize5 As String
-        Dim Wsize6 As String
-        Dim Wsize7 As String
-        Dim Wsize8 As String
-        Dim Wsize9 As String
-        Dim Wsize10 As String
-        Dim Wsize11 As String
-        Dim Wsize12 As String
-        Dim Wsize13 As String
-        Dim Wsize14 As String
-        Dim Wsize15 As String
-        Dim Wsize16 As String
-        Dim Wsize17 As String
-        Dim Wsize18 As String
-        Dim Wsize19 As String
-        Dim Wsize20 As String
-        Dim Wsize21 As String
-        Dim Wsize22 As String
-
         Dim aValue() As String
 
         'The following code reads the WallSizeString values from the saved BinWirter file "ClassWallSizes.Bin" 
@@ -90,34 +67,15 @@ Public Class WallSize
             Finally
                 FsRead.Close()
             End Try
-            Wsize1 = WallSizeString.Wsize1
-            Wsize2 = WallSizeString.Wsize2
-            Wsize3 = WallSizeString.Wsize3
-            Wsize4 = WallSizeString.Wsize4
-            Wsize5 = WallSizeString.Wsize5
-            Wsize6 = WallSizeString.Wsize6
-            Wsize7 = WallSizeString.Wsize7
-            Wsize8 = WallSizeString.Wsize8
-            Wsize9 = WallSizeString.Wsize9
-            Wsize10 = WallSizeString.Wsize10
-            Wsize11 = WallSizeString.Wsize11
-            Wsize12 = WallSizeString.Wsize12
-            Wsize13 = WallSizeString.Wsize13
-            Wsize14 = WallSizeString.Wsize14
-            Wsize15 = WallSizeString.Wsize15
-            Wsize16 = WallSizeString.Wsize16
-            Wsize17 = WallSizeString.Wsize17
-            Wsize18 = WallSizeString.Wsize18
-            Wsize19 = WallSizeString.Wsize19
-            Wsize20 = WallSizeString.Wsize20
-            Wsize21 = WallSizeString.Wsize21
-            Wsize22 = WallSizeString.Wsize22
 
             ' Wsize1 becomes index 0. The Select Case tables below use these same zero-based
             ' positions.
-            aValue = New String() {Wsize1, Wsize2, Wsize3, Wsize4, Wsize5, Wsize6, Wsize7, Wsize8, Wsize9, _
-                                   Wsize10, Wsize11, Wsize12, Wsize13, Wsize14, Wsize15, Wsize16, Wsize17, _
-                                   Wsize18, Wsize19, Wsize20, Wsize21, Wsize22}
+            aValue = New String() {WallSizeString.Wsize1, WallSizeString.Wsize2, WallSizeString.Wsize3, WallSizeString.Wsize4, _
+                                   WallSizeString.Wsize5, WallSizeString.Wsize6, WallSizeString.Wsize7, WallSizeString.Wsize8, _
+                                   WallSizeString.Wsize9, WallSizeString.Wsize10, WallSizeString.Wsize11, WallSizeString.Wsize12, _
+                                   WallSizeString.Wsize13, WallSizeString.Wsize14, WallSizeString.Wsize15, WallSizeString.Wsize16, _
+                                   WallSizeString.Wsize17, WallSizeString.Wsize18, WallSizeString.Wsize19, WallSizeString.Wsize20, _
+                                   WallSizeString.Wsize21, WallSizeString.Wsize22}
 
 
             'Clears all of the Wall Size Combo Boxes
