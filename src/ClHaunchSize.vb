@@ -36,7 +36,7 @@ Public Class ClHaunchSize
 
         Dim aValue() As String
 
-        'The following code reads the HaunchString values from the saved BinWirter file "ClassHaunchSizes.Bin" 
+        'The following code reads the HaunchString values from the saved BinWriter file "ClassHaunchSizes.Bin" 
         If File.Exists("ClassHaunchSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassHaunchSizes.Bin")
             Try

@@ -37,7 +37,7 @@ Public Class ClPilCboSize
 
         Dim aValue() As String
 
-        'The following code reads the PilSizes values from the saved BinWirter file "ClassPilSizes.Bin" 
+        'The following code reads the PilSizes values from the saved BinWriter file "ClassPilSizes.Bin" 
         If File.Exists("ClassPilSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassPilSizes.Bin")
             Try

@@ -24,7 +24,7 @@ Public Class ClReBarSize
         Dim aValue() As String
 
 
-        'The following code reads the BarSizesString values from the saved BinWirter file "ClassReBarSizes.Bin" 
+        'The following code reads the BarSizesString values from the saved BinWriter file "ClassReBarSizes.Bin" 
         If File.Exists("ClassReBarSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassReBarSizes.Bin")
             Try

@@ -50,7 +50,7 @@ Public Class ClBarSpacing
         Dim aValue() As String
 
 
-        'The following code reads the BarSpacingStrings values from the saved BinWirter file "ClassReBarSpacing.Bin" 
+        'The following code reads the BarSpacingStrings values from the saved BinWriter file "ClassReBarSpacing.Bin" 
         If File.Exists("ClassReBarSpacing.Bin") = True Then
             FsRead = File.OpenRead("ClassReBarSpacing.Bin")
             Try

@@ -34,7 +34,7 @@ Public Class ClSlabSize
 
         Dim aValue() As String
 
-        'The following code reads the SlabString values from the saved BinWirter file "ClassSlabSizes.Bin" 
+        'The following code reads the SlabString values from the saved BinWriter file "ClassSlabSizes.Bin" 
         If File.Exists("ClassSlabSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassSlabSizes.Bin")
             Try

@@ -55,7 +55,7 @@ Public Class WallSize
 
         Dim aValue() As String
 
-        'The following code reads the WallSizeString values from the saved BinWirter file "ClassWallSizes.Bin" 
+        'The following code reads the WallSizeString values from the saved BinWriter file "ClassWallSizes.Bin" 
         If File.Exists("ClassWallSizes.Bin") = True Then
             FsRead = File.OpenRead("ClassWallSizes.Bin")
             Try

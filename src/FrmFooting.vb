@@ -23,7 +23,7 @@ Public Class FrmFooting
     Private Ftg1Price, Ftg2Price, Pier1FtgPrice, Pier2FtgPrice As Decimal
     Private BulkTotalPrice, Extras As Decimal
 
-    'Footing 1 Prependencies
+    'Footing 1 Inputs
     Private F1Size As Integer
     Private F1LF As Single
     Private F1BulkQ As Integer
@@ -34,7 +34,7 @@ Public Class FrmFooting
     Private F1CrossBarB As Boolean
     Private F1CrossSpace As Integer
 
-    'Footing 2 Prependencies
+    'Footing 2 Inputs
     Private F2Size As Integer
     Private F2LF As Single
     Private F2BulkQ As Integer
@@ -45,19 +45,19 @@ Public Class FrmFooting
     Private F2CrossBarB As Boolean
     Private F2CrossSpace As Integer
 
-    'Pier Nos.1 Prependencies
+    'Pier Nos.1 Inputs
     Private Pier1Q As Integer
     Private Pier1Size As Integer
     Private Pier1BedF1B As Boolean
     Private Pier1BedF2B As Boolean
 
-    'Pier Nos.2 Prependencies
+    'Pier Nos.2 Inputs
     Private Pier2Q As Integer
     Private Pier2Size As Integer
     Private Pier2BedF1B As Boolean
     Private Pier2BedF2B As Boolean
 
-    'Bulk Needs Prependencies
+    'Bulk Needs Inputs
     Private FPumpTruckB As Boolean
     Private FHotWaterB As Boolean
     Private FCalciumB As Boolean

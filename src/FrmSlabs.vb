@@ -349,7 +349,7 @@ Public Class FrmSlabs
 
         Dim Sl1Thick As Integer
 
-        'Slab1 Calcutions
+        'Slab1 Calculations
         '--------------------------------------------------
         If (CboS1Thick.SelectedIndex < 0) Or _
            (Not IsNumeric(TxtS1SF.Text)) Then  'figure that dam slab
@@ -387,7 +387,7 @@ Public Class FrmSlabs
 
         Dim Sl2Thick As Integer
 
-        'Slab2 Calcutions
+        'Slab2 Calculations
         '--------------------------------------------------
         If (CboS2Thick.SelectedIndex < 0) Or _
            (Not IsNumeric(TxtS2SF.Text)) Then  'figure that dam slab
@@ -403,7 +403,7 @@ Public Class FrmSlabs
             Else
                 Waste = CSng(TxtS2Waste.Text.Trim("%"c))
             End If
-            Sl2Thick = CboS2Thick.SelectedIndex    'Get the index for Slab2 Thiccness
+            Sl2Thick = CboS2Thick.SelectedIndex    'Get the index for Slab2 Thickness
 
             'Calculate the slab 
             S2TConc = ((S2SF * SlabSize.SlabThick(Sl2Thick) / 27) * (((Waste / 100) + 1)))
@@ -417,7 +417,7 @@ Public Class FrmSlabs
 
         Dim Sl3Thick As Integer
 
-        'Slab 3 Calcutions
+        'Slab 3 Calculations
         '--------------------------------------------------
         If (CboS3Thick.SelectedIndex < 0) Or _
            (Not IsNumeric(TxtS3SF.Text)) Then  'figure that dam slab
@@ -434,7 +434,7 @@ Public Class FrmSlabs
                 Waste = CSng(TxtS3Waste.Text.Trim("%"c))
             End If
 
-            Sl3Thick = CboS3Thick.SelectedIndex    'Get the index for Slab3 Thiccness
+            Sl3Thick = CboS3Thick.SelectedIndex    'Get the index for Slab3 Thickness
 
             'Calculate the slab 
             S3TConc = ((S3SF * SlabSize.SlabThick(Sl3Thick) / 27) * (((Waste / 100) + 1)))
@@ -453,7 +453,7 @@ Public Class FrmSlabs
         Dim hl1thick As Integer
         Dim Waste As Single
 
-        'Haunch 1 Calcutions
+        'Haunch 1 Calculations
         '--------------------------------------------------
         If (Not IsNumeric(TxtS1HaunchLF.Text)) Or _
         (CboS1Haunch.SelectedIndex < 0) Then  'figure that dam slab
@@ -471,7 +471,7 @@ Public Class FrmSlabs
 
 
         H1LF = CSng(TxtS1HaunchLF.Text)
-        hl1thick = CboS1Haunch.SelectedIndex    'Get the index for haunch1 Thiccness
+        hl1thick = CboS1Haunch.SelectedIndex    'Get the index for haunch1 Thickness
 
         'Calculate the slab 
         H1TConc = (H1LF * SlabSize.HaunchSize(hl1thick) / 27) * (((Waste / 100) + 1))
@@ -483,7 +483,7 @@ Public Class FrmSlabs
 
         Dim hlthick As Integer
         Dim Waste As Single
-        'Haunch 2 Calcutions
+        'Haunch 2 Calculations
         '--------------------------------------------------
         If (Not IsNumeric(TxtS2HaunchLF.Text)) Or _
         (CboS2Haunch.SelectedIndex < 0) Then  'figure that dam slab
@@ -501,7 +501,7 @@ Public Class FrmSlabs
         End If
 
         H2LF = CSng(TxtS2HaunchLF.Text)
-        hlthick = CboS2Haunch.SelectedIndex    'Get the index for haunch2 Thiccness
+        hlthick = CboS2Haunch.SelectedIndex    'Get the index for haunch2 Thickness
 
         'Calculate the slab 
         H2TConc = (H2LF * SlabSize.HaunchSize(hlthick) / 27) * (((Waste / 100) + 1))
@@ -512,7 +512,7 @@ Public Class FrmSlabs
 
         Dim hl3thick As Integer
         Dim Waste As Single
-        'Haunch 3 Calcutions
+        'Haunch 3 Calculations
         '--------------------------------------------------
         If (Not IsNumeric(Txts3HaunchLF.Text)) Or _
            (CboS3Haunch.SelectedIndex < 0) Then  'figure that dam slab
@@ -530,7 +530,7 @@ Public Class FrmSlabs
         End If
 
         H3LF = CSng(Txts3HaunchLF.Text)
-        hl3thick = CboS3Haunch.SelectedIndex    'Get the index for haunch3 Thiccness
+        hl3thick = CboS3Haunch.SelectedIndex    'Get the index for haunch3 Thickness
 
         'Calculate the slab 
         H3TConc = (H3LF * SlabSize.HaunchSize(hl3thick) / 27) * (((Waste / 100) + 1))
